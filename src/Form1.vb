@@ -128,4 +128,61 @@ Public Class Form1
     End Sub
 
 
+    Private Sub BuildSQLConnection()
+        Try
+            SqlConnectionString = IO.File.ReadAllText(FileSqlConnection).Trim()
+            Using con As New FbConnection(SqlConnectionString)
+                con.Open()
+                LabelSqlConnection.Text = "Connected: " + con.Database
+            End Using
+        Catch ex As Exception
+            ' A missing file or a refused connection leaves "NO Connection"; the window opens anyway.
+        End Try
+    End Sub
+
+    Public Sub SQL_Read_Complete()
+        Try
+            Using da As New FbDataAdapter("SELECT ArtNo, ArtText, ArtLocation, CurValue FROM " + SqlTabelleStamm, SqlConnectionString)
+                DataTable1.Clear()
+                da.Fill(DataTable1)
+            End Using
+            BindingSource1.DataSource = DataTable1
+            ' Mono's DataGridView maps its columns to the data only when its own DataSource is set.
+            DataGridView1.DataSource = Nothing
+            DataGridView1.DataSource = BindingSource1
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Read", MessageBoxButtons.OK, MessageBoxIcon.Stop)
+        End Try
+    End Sub
+
+    Public Sub SQL_Update_DRV()
+        Try
+            Dim drv As DataRowView = BindingSource1.Current
+            Using con As New FbConnection(SqlConnectionString)
+                con.Open()
+                Dim cmd As New FbCommand("UPDATE " + SqlTabelleStamm + " SET ArtText = @ArtText, ArtLocation = @ArtLocation, CurValue = @CurValue WHERE ArtNo = @ArtNo", con)
+                cmd.Parameters.AddWithValue("@ArtText", drv.Item("ArtText"))
+                cmd.Parameters.AddWithValue("@ArtLocation", drv.Item("ArtLocation"))
+                cmd.Parameters.AddWithValue("@CurValue", drv.Item("CurValue"))
+                cmd.Parameters.AddWithValue("@ArtNo", drv.Item("ArtNo"))
+                cmd.ExecuteNonQuery()
+            End Using
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Update Item", MessageBoxButtons.OK, MessageBoxIcon.Stop)
+        End Try
+    End Sub
+
+    Public Sub SQL_Delete_Item(ByVal ArtNo As String)
+        Try
+            Using con As New FbConnection(SqlConnectionString)
+                con.Open()
+                Dim cmd As New FbCommand("DELETE FROM " + SqlTabelleStamm + " WHERE ArtNo = @ArtNo", con)
+                cmd.Parameters.AddWithValue("@ArtNo", ArtNo)
+                cmd.ExecuteNonQuery()
+            End Using
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Delete Item", MessageBoxButtons.OK, MessageBoxIcon.Stop)
+        End Try
+    End Sub
+
 End Class
