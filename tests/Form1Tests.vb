@@ -78,13 +78,12 @@ Public Class Form1Tests
     End Function
 
     ' Shows Form1 as the program starts it, and reads the list with the Read button.
-    Private Function StartAndRead() As Form1
+    Private Sub StartAndRead()
         Main = New Form1()
         Main.Show()
         Main.Button1.PerformClick()
         Application.DoEvents()
-        Return Main
-    End Function
+    End Sub
 
     ' Clicks a button that opens a modal window, and returns when that window has closed.
     Private Sub ClickAndWait(ByVal item As ToolStripItem)
@@ -124,6 +123,7 @@ Public Class Form1Tests
         Assert.AreEqual("A3", Main.TbArtNr1.Text)
         Assert.AreEqual("Gamma", Main.TbArtText1.Text)
     End Sub
+
     <Test>
     Public Sub Add_InsertsTheEntriesAndListsThem()
         StartAndRead()
