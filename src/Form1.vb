@@ -74,6 +74,7 @@ Public Class Form1
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim dv As DataRowView
         dv = BindingSource1.Current
+        If dv Is Nothing Then Exit Sub
         Dim value As Decimal
         Dim zugang As Decimal
         Try
@@ -105,6 +106,7 @@ Public Class Form1
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim dv As DataRowView
         dv = BindingSource1.Current
+        If dv Is Nothing Then Exit Sub
         Dim value As Decimal
         Dim zugang As Decimal
         Try

@@ -189,8 +189,15 @@ Public Class Form1Tests
     End Sub
 
     <Test>
-    Public Sub Stock_PlusAndMinusBook_UnparsableEntryChangesNothing()
-        StartAndRead()
+    Public Sub Stock_PlusAndMinusBook_UnparsableEntryOrNoRowChangesNothing()
+        ' Before Read there is no current row: + and - book nothing.
+        Main = New Form1()
+        Main.Show()
+        Main.TbAbgangZugang.Text = "3"
+        Main.Button2.PerformClick()
+        Main.Button3.PerformClick()
+        Main.Button1.PerformClick()
+        Application.DoEvents()
         Main.TbAbgangZugang.Text = "3"
         Main.Button2.PerformClick()
         Assert.AreEqual(8D, Column("CurValue", "A1"))
