@@ -108,7 +108,7 @@ Public Class Form1
         dv = BindingSource1.Current
         If dv Is Nothing Then Exit Sub
         Dim value As Decimal
-        Dim zugang As Decimal
+        Dim abgang As Decimal
         Try
             value = Decimal.Parse(dv.Item("CurValue"))
         Catch ex As Exception
@@ -116,14 +116,14 @@ Public Class Form1
 
         End Try
         Try
-            zugang = Decimal.Parse(TbAbgangZugang.Text)
+            abgang = Decimal.Parse(TbAbgangZugang.Text)
             TbAbgangZugang.Text = ""
         Catch ex As Exception
 
             Exit Sub
         End Try
         ' Example: stock 5, entry 3 gives 2; no lower bound is checked.
-        value = value - zugang
+        value = value - abgang
         dv.Item("CurValue") = value
         BindingSource1.EndEdit()
         SQL_Update_DRV()
